@@ -17,7 +17,6 @@ Partial Class frmNuGenPrim
                 End If
             End If
         End If
-        System.Windows.Forms.Application.DoEvents()
 
         MyBase.Dispose(disposing)
     End Sub
