@@ -50,6 +50,7 @@ Public Class PanelTests
     <Fact>
     Public Sub CaptureSavesTheDraggedPartAndBringsThePanelBack()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Dim escaped As DialogResult
         Using panel As frmNuGenPrim = BuildPanel(), watcher As Timer = WhenShown(Of frmCapture)(
             Sub(capture)
                 Dim grabbed As Bitmap = CType(capture.nuGenScreenCap1.BackgroundImage, Bitmap)
@@ -58,11 +59,14 @@ Public Class PanelTests
                 Drag(capture.nuGenScreenCap1, New Point(100, 100), New Point(300, 250))
                 capture.nuGenScreenCap1.SaveSelection(file)
                 Raise(capture, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+                escaped = capture.DialogResult
+                capture.Close()
             End Sub)
             panel.Show()
             panel.SpinEdit1.Value = 0
             panel.UiButton1.PerformClick()
 
+            Assert.Equal(DialogResult.Cancel, escaped)
             Assert.True(panel.Visible)
             Using saved As New Bitmap(file)
                 Assert.Equal(New Size(200, 150), saved.Size)
