@@ -44,7 +44,13 @@ Public Class NuGenScreenCap
         If _selection.Width < 1 OrElse _selection.Height < 1 Then Return
 
         Using dialog As New SaveFileDialog With {.Filter = "PNG image (*.png)|*.png", .FileName = "Capture.png"}
-            If dialog.ShowDialog(Me) = DialogResult.OK Then SaveSelection(dialog.FileName)
+            Try
+                If dialog.ShowDialog(Me) = DialogResult.OK Then SaveSelection(dialog.FileName)
+            Catch ex As Exception
+                ' A failed save says why and keeps the screen open, to save the selection elsewhere.
+                MessageBox.Show(ex.Message, ParentForm.Text)
+                Return
+            End Try
         End Using
         ParentForm.DialogResult = DialogResult.OK
     End Sub

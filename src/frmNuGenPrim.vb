@@ -32,7 +32,7 @@ Public Class frmNuGenPrim
 
         Try
             ' The panel stays hidden through the countdown and the capture. It is shown again
-            ' after a cancel or a finished capture, but an exception leaves it hidden.
+            ' after a cancel or a finished capture, and after an error, with the error's message.
             Application.DoEvents()
             Me.Hide()
 
@@ -65,7 +65,9 @@ DispouseCleanup:
                 GC.Collect()
             Catch
             End Try
-        Catch
+        Catch ex As Exception
+            Me.Show()
+            MessageBox.Show(ex.Message, Me.Text)
         End Try
 
     End Sub

@@ -182,4 +182,27 @@ Public Class PanelTests
         End Using
         IO.File.Delete(file)
     End Sub
+
+    <Fact>
+    Public Sub AFailedSaveSaysWhyAndKeepsTheScreenOpen()
+        Dim told As String = Nothing
+        Dim closer As Timer = Nothing
+        Using capture As New frmCapture, saver As Timer = WhenShown(Of Form)(
+            Sub(dialog)
+                closer = WhenShown(Of Form)(Sub(box)
+                                                told = box.Text
+                                                box.Close()
+                                            End Sub)
+                ' A folder that can't be written, even by root.
+                dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "Capture.png").Text = "/proc/Capture.png"
+                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+            End Sub)
+            Drag(capture.nuGenScreenCap1, New Point(100, 100), New Point(300, 250))
+            Raise(capture.nuGenScreenCap1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 300, 250, 0))
+            closer.Dispose()
+
+            Assert.Equal(capture.Text, told)
+            Assert.Equal(DialogResult.None, capture.DialogResult)
+        End Using
+    End Sub
 End Class
