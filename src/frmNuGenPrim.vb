@@ -14,13 +14,12 @@ Public Class frmNuGenPrim
     End Sub
 
     Private Sub CheckEdit1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckEdit1.CheckedChanged
-        Dim tmptrueval As Boolean = True
         Try
             Select Case CheckEdit1.Checked
                 Case False
                     ' Errors from changing ShowInTaskbar are swallowed by the empty Catch.
                     Me.ShowInTaskbar = False
-                Case tmptrueval
+                Case True
                     Me.ShowInTaskbar = True
             End Select
         Catch
