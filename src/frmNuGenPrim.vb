@@ -44,7 +44,7 @@ Public Class frmNuGenPrim
                     tmpfrmDwnCnt.Dispose()
                     tmpfrmDwnCnt = Nothing
                     Me.Show()
-                    GoTo DispouseCleanup
+                    GoTo DisposeCleanup
             End Select
 
             tmpfrmDwnCnt.Close()
@@ -59,7 +59,7 @@ Public Class frmNuGenPrim
             tmpFrmCap = Nothing
             Me.Show()
 
-DispouseCleanup:
+DisposeCleanup:
             Try
                 GC.Collect()
             Catch
